@@ -1,0 +1,52 @@
+Partial Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavPR_PED00 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED04 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED06 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED07 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED08 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED09 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED10 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED19 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED21 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPR_PED22 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents LblCurrentConnection As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblLoginUser As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents NavBarControl2 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavGroup As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavPER00 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER03 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER04 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER04A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER05 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER06 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER07 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER08 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER09 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER10 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl4 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup3 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavPER41 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER42 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER43 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER44 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPER45 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl5 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup4 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavPEP01B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPEP02 As DevExpress.XtraNavBar.NavBarItem
+End Class
