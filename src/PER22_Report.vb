@@ -1,0 +1,15 @@
+Public Class PER22_Report
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "PER22_Report.rpt"
+        End Get
+        Set
+        End Set
+    End Property
+End Class

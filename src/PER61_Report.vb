@@ -1,0 +1,15 @@
+Public Class PER61_Report
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "PER61_Report.rpt"
+        End Get
+        Set
+        End Set
+    End Property
+End Class
