@@ -8,7 +8,7 @@ LOGINS="admin:secret clerk:secret"
 
 install_and_build() {
     local need=""
-    for p in mono-devel xvfb xauth; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done
+    for p in mono-devel xvfb xauth fonts-thai-tlwg; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done
     if [ -n "$need" ]; then
         apt-get update -qq
         DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null

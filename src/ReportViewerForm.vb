@@ -14,7 +14,7 @@ Public Class ReportViewerForm
         Me.Text = caption
         Me.Icon = My.Resources.Printer
         m_Rpt = report
-        m_Hash = If(hash, New Hashtable)
+        m_Hash = hash
         ' ReportParameterList holds one line per report code: CODE=NAME1,NAME2,...
         For Each line As String In My.Resources.ReportParameterList.Split(New Char() {ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
             Dim pair() As String = line.Split("="c)
