@@ -1,6 +1,5 @@
 ' Stands in for DevExpress.XtraEditors: each editor is the matching Windows Forms control, with the
 ' Properties, Appearance and EditValue members the forms set and read.
-Imports System.IO
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
@@ -52,8 +51,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class TextEdit
         Inherits TextBox
-        Private _editValue As Object = ""
-        Private _syncing As Boolean
 
         Public Sub New()
             Properties = New RepositoryItemTextEdit(Me)
@@ -61,27 +58,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Properties As RepositoryItemTextEdit
         Public Property EnterMoveNextControl As Boolean
-
-        ''' <summary>The edited value; Text shows it, and typing changes it.</summary>
-        Public Property EditValue As Object
-            Get
-                Return _editValue
-            End Get
-            Set(value As Object)
-                _editValue = value
-                _syncing = True
-                Try
-                    Text = Convert.ToString(value)
-                Finally
-                    _syncing = False
-                End Try
-            End Set
-        End Property
-
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            If Not _syncing Then _editValue = Text
-            MyBase.OnTextChanged(e)
-        End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
@@ -313,7 +289,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>Shows EditValue (an Image, or image bytes) as sized by Properties.SizeMode.</summary>
+    ''' <summary>Shows EditValue, an Image, as sized by Properties.SizeMode.</summary>
     Public Class PictureEdit
         Inherits PictureBox
         Private _editValue As Object
@@ -331,8 +307,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Object)
                 _editValue = value
-                Dim bytes = TryCast(value, Byte())
-                Image = If(bytes IsNot Nothing, Drawing.Image.FromStream(New MemoryStream(bytes)), TryCast(value, Drawing.Image))
+                Image = TryCast(value, Drawing.Image)
             End Set
         End Property
     End Class
