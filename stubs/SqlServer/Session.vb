@@ -29,6 +29,7 @@ Public Class Session
         "(?<g>\bGETDATE\s*\(\s*\))|(?<c>\bCONVERT\s*\(\s*N?VARCHAR\s*(?:\(\s*\d+\s*\))?\s*,(?<e>(?:[^,()']|\([^()]*\))+),\s*103\s*\))|" &
         "(?<![\w.\]@$#])(?<q>" & Id & "(?:\." & Id & "?){0,2}\." & Id & ")|\[[^\]]*\]", RegexOptions.IgnoreCase)
     Private Shared ReadOnly Splitter As New Regex("'(?:[^']|'')*'|\[[^\]]*\]|--[^\n]*|/\*[\s\S]*?\*/|;")
+    Private Shared ReadOnly ProcText As New Regex(Lead & "CREATE\s+PROC(?:EDURE)?\s+(?<n>[^\s(]+)(?<a>[\s\S]*?)\bAS\b(?<b>[\s\S]*)$", RegexOptions.IgnoreCase)
 
     Public Shared Function FileOf(name As String) As String
         Return Path.Combine(DataDir, name & ".db")
@@ -52,12 +53,12 @@ Public Class Session
         End If
     End Sub
 
-    ''' <summary>One batch: a CREATE PROCEDURE (kept in the database's __procedures table) or statements.</summary>
+    ''' <summary>One batch: a CREATE PROCEDURE (kept whole in the database's __procedures table) or statements.</summary>
     Public Sub RunBatch(sql As String, args As Dictionary(Of String, Object), results As List(Of Result))
-        Dim p = Regex.Match(sql, Lead & "CREATE\s+PROC(?:EDURE)?\s+(?<n>[^\s(]+)[\s\S]*?\bAS\b(?<b>[\s\S]*)$", RegexOptions.IgnoreCase)
+        Dim p = ProcText.Match(sql)
         If p.Success Then
             Execute("CREATE TABLE IF NOT EXISTS main.__procedures (name TEXT PRIMARY KEY COLLATE NOCASE, body TEXT)")
-            Execute("INSERT OR REPLACE INTO main.__procedures VALUES (@n, @b)", "@n", ProcName(p.Groups("n").Value), "@b", p.Groups("b").Value)
+            Execute("INSERT OR REPLACE INTO main.__procedures VALUES (@n, @b)", "@n", ProcName(p.Groups("n").Value), "@b", sql)
             results.Add(New Result)
         Else
             RunStatements(sql, args, results)
@@ -75,7 +76,16 @@ Public Class Session
         Catch ex As SqliteException
         End Try
         If body Is Nothing Then Throw New SqlError(2812, $"Could not find stored procedure '{name}'.")
-        RunStatements(CStr(body), args, results)
+        Dim p = ProcText.Match(CStr(body))
+        ' A text value given for an INT or NUMERIC parameter must convert, as SQL Server requires.
+        For Each d As Match In Regex.Matches(p.Groups("a").Value, "(?<k>@\w+)\s+(?<t>INT|NUMERIC|DECIMAL)\b", RegexOptions.IgnoreCase)
+            Dim v As Object = Nothing, t = d.Groups("t").Value.ToLowerInvariant()
+            If args.TryGetValue(d.Groups("k").Value, v) AndAlso TypeOf v Is String AndAlso Not If(t = "int", Integer.TryParse(CStr(v), 0),
+                    Decimal.TryParse(CStr(v), Globalization.NumberStyles.Float And Not Globalization.NumberStyles.AllowExponent, Nothing, 0D)) Then
+                Throw New SqlError(8114, $"Error converting data type nvarchar to {t}.")
+            End If
+        Next
+        RunStatements(If(p.Success, p.Groups("b").Value, CStr(body)), args, results)
     End Sub
 
     Private Sub RunStatements(sql As String, args As Dictionary(Of String, Object), results As List(Of Result))
