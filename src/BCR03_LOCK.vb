@@ -115,8 +115,8 @@ Public Class BCR03_LOCK
         Dim sqlconnNN As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-nava.example;persist security info=False;initial catalog=TORTETIX_NAVA")
 
         Dim _ArrList As New ArrayList
-        sqlconnNN.Open()
         Try
+            sqlconnNN.Open()
             Dim comm1 As SqlCommand = sqlconnNN.CreateCommand
             comm1.Connection = sqlconnNN
             comm1.CommandType = CommandType.StoredProcedure
@@ -139,8 +139,8 @@ Public Class BCR03_LOCK
         Dim sqlconnSRI As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-sri.example;persist security info=False;initial catalog=TORTETIX_SRI")
 
         Dim _ArrList As New ArrayList
-        sqlconnSRI.Open()
         Try
+            sqlconnSRI.Open()
             Dim comm1 As SqlCommand = sqlconnSRI.CreateCommand
             comm1.Connection = sqlconnSRI
             comm1.CommandType = CommandType.StoredProcedure
@@ -187,8 +187,8 @@ Public Class BCR03_LOCK
         Dim sqlconnNN As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-nava.example;persist security info=False;initial catalog=TORTETIX_NAVA")
 
         Dim _ArrList As New ArrayList
-        sqlconnNN.Open()
         Try
+            sqlconnNN.Open()
             Dim comm1 As SqlCommand = sqlconnNN.CreateCommand
             comm1.Connection = sqlconnNN
             comm1.CommandType = CommandType.StoredProcedure
@@ -211,8 +211,8 @@ Public Class BCR03_LOCK
         Dim sqlconnSRI As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-sri.example;persist security info=False;initial catalog=TORTETIX_SRI")
 
         Dim _ArrList As New ArrayList
-        sqlconnSRI.Open()
         Try
+            sqlconnSRI.Open()
             Dim comm1 As SqlCommand = sqlconnSRI.CreateCommand
             comm1.Connection = sqlconnSRI
             comm1.CommandType = CommandType.StoredProcedure

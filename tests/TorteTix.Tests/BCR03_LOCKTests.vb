@@ -64,4 +64,25 @@ Public Class BCR03_LOCKTests
         Assert.Equal("", Lock("TORTETIX_NAVA")(0))
         Assert.False(Run(Function() f.chkNN.Checked))
     End Sub
+
+    <Fact>
+    Public Sub LinkedSiteThatRefusesTheConnectionShowsTheErrorAndReloadsThePanels()
+        Dim f = OpenLockScreen()
+        ' Locked by another user behind the form's back; the form still shows both sites unlocked.
+        Row("UPDATE TORTETIX_NAVA.dbo.CS_STATUS_LOCK SET [LOCK] = '*', [USER_ID] = 'other'")
+        Row("UPDATE TORTETIX_SRI.dbo.CS_STATUS_LOCK SET [LOCK] = '*', [USER_ID] = 'other'")
+        TorteTix.Configuration.CFPasswd = "wrong"
+        Try
+            For Each button In Run(Function() {f.BtnLockNN, f.BtnLockSRI, f.BtnUnlockNN, f.BtnUnlockSRI})
+                Assert.Contains("Login failed for user 'admin'.", Assert.Single(Act(Sub() button.PerformClick())))
+                Assert.True(Run(Function() f.chkNN.Checked AndAlso f.chkSRI.Checked AndAlso f.tbxUSER_ID_SRI.Text = "other"))
+            Next
+            Assert.Equal({"*", "other"}, Row("SELECT [LOCK], [USER_ID] FROM TORTETIX_NAVA.dbo.CS_STATUS_LOCK"))
+            Assert.Equal({"*", "other"}, Row("SELECT [LOCK], [USER_ID] FROM TORTETIX_SRI.dbo.CS_STATUS_LOCK"))
+        Finally
+            TorteTix.Configuration.CFPasswd = Password
+            Row("UPDATE TORTETIX_NAVA.dbo.CS_STATUS_LOCK SET [LOCK] = NULL")
+            Row("UPDATE TORTETIX_SRI.dbo.CS_STATUS_LOCK SET [LOCK] = NULL")
+        End Try
+    End Sub
 End Class
