@@ -2,18 +2,17 @@ Partial Public Class PRP01
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Checks only that the two key fields are not empty and focuses the first empty one. A value
-    ''' made only of spaces passes here.
+    ''' Checks only that the two key fields are not blank and focuses the first blank one.
     ''' </summary>
     Private Function ValidateSave() As Boolean
 
-        If TbxPCODE.Text = "" Then
+        If TbxPCODE.Text.Trim = "" Then
             MsgBox("กรุณากรอกรหัสพนักงาน ก่อนสั่งบันทึก")
             TbxPCODE.Focus()
             Return False
         End If
 
-        If TbxYEAR.Text = "" Then
+        If TbxYEAR.Text.Trim = "" Then
             MsgBox("กรุณากรอก ปี ก่อนสั่งบันทึก")
             TbxYEAR.Focus()
             Return False
@@ -24,18 +23,16 @@ Partial Public Class PRP01
 
     ''' <summary>
     ''' Sends every field on the form to PRP01_PROC001 in one call on the shared sqlconn. Any
-    ''' exception is shown in a message box and swallowed, so the caller cannot tell whether the
-    ''' save succeeded.
+    ''' exception is shown in a message box; the result tells the caller whether the save succeeded.
     ''' </summary>
-    Private Sub SaveData()
+    Private Function SaveData() As Boolean
         Try
             sqlconn.Open()
             Dim sqlcomm As SqlClient.SqlCommand = sqlconn.CreateCommand
             sqlcomm.CommandType = CommandType.StoredProcedure
             sqlcomm.CommandText = "[PRP01_PROC001]"
 
-            ' YEAR and PCODE are trimmed here but not in ValidateSave, so a key of only spaces
-            ' reaches the procedure as an empty string.
+            ' YEAR and PCODE are sent trimmed, as ValidateSave checks them.
             sqlcomm.Parameters.AddWithValue("@p_YEAR", TbxYEAR.Text.Trim)
             sqlcomm.Parameters.AddWithValue("@p_PCODE", TbxPCODE.Text.Trim)
             sqlcomm.Parameters.AddWithValue("@p_M_ID", ParamText(TbxM_ID.Text))
@@ -89,14 +86,16 @@ Partial Public Class PRP01
 
             sqlcomm.ExecuteNonQuery()
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         Finally
             ' Runs whether or not the call succeeded, so the shared connection is not left open
             ' for the next load or save.
             sqlconn.Close()
         End Try
-    End Sub
+    End Function
 
     Private Sub PRP01_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         My.Forms.MainMenu.NavPR_PRP01.Enabled = True
@@ -148,9 +147,10 @@ Partial Public Class PRP01
             Exit Sub
         End If
 
-        SaveData()
-        ' Runs even when SaveData failed, because SaveData swallows its errors. The form then
-        ' shows what the database holds.
+        ' A failed save keeps the user's edits on the form; a saved one shows what the database holds.
+        If Not SaveData() Then
+            Exit Sub
+        End If
         LoadDetail()
     End Sub
 

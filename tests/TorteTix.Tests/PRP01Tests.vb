@@ -96,6 +96,24 @@ Public Class PRP01Tests
     End Sub
 
     <Fact>
+    Public Sub SaveThatTheServerRefusesKeepsTheEditsOnTheForm()
+        Dim f = OpenPRP01()
+        Assert.Empty(Act(Sub() EnterCode(f, "E001")))
+        Dim stored = Row("SELECT DONATION, [USER_ID], UPDATE_TIME FROM CS_SALARY.dbo.CS_TAX_REDUCT WHERE [YEAR] = @p0 AND PCODE = @p1", "2025", "E001")
+        Assert.Contains("Error converting data type nvarchar to numeric.", Assert.Single(Act(Sub()
+                                                                                                  f.TbxDONATION.Text = "2,500"
+                                                                                                  f.TbxM_MNAME.Text = "มาลัย"
+                                                                                                  f.BtnSave.PerformClick()
+                                                                                              End Sub)))
+        Run(Sub()
+                Assert.Equal("2,500", f.TbxDONATION.Text)
+                Assert.Equal("มาลัย", f.TbxM_MNAME.Text)
+                Assert.Equal("UPDATE", f.BtnSave.Text)
+            End Sub)
+        Assert.Equal(stored, Row("SELECT DONATION, [USER_ID], UPDATE_TIME FROM CS_SALARY.dbo.CS_TAX_REDUCT WHERE [YEAR] = @p0 AND PCODE = @p1", "2025", "E001"))
+    End Sub
+
+    <Fact>
     Public Sub EmployeeWithoutATaxRecordLoadsEmptyForTheTypedYearAndSaveCreatesIt()
         Dim f = OpenPRP01()
         Assert.Empty(Act(Sub()
