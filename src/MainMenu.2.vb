@@ -146,12 +146,12 @@ Partial Public Class MainMenu
 #End Region
 #Region "TA04"
     ''' <summary>
-    ''' One handler serves both NavTA04 and NavTA04_1, yet only NavTA04 is disabled. NavTA04_1 stays
-    ''' clickable and opens a new TA04 every time.
+    ''' One handler serves both NavTA04 and NavTA04_1, and both are disabled while TA04 is open.
     ''' </summary>
     Private Sub NavTA04_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavTA04.LinkClicked, NavTA04_1.LinkClicked
         Dim Frm As New TA04
         NavTA04.Enabled = False
+        NavTA04_1.Enabled = False
         Frm.Show()
     End Sub
 #End Region

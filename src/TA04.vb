@@ -11,5 +11,6 @@ Public Class TA04
 
     Private Sub TA04_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         My.Forms.MainMenu.NavTA04.Enabled = True
+        My.Forms.MainMenu.NavTA04_1.Enabled = True
     End Sub
 End Class
