@@ -114,7 +114,6 @@ Public Class BCR03_LOCK
     Private Sub BtnLockNN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockNN.Click
         Dim sqlconnNN As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-nava.example;persist security info=False;initial catalog=TORTETIX_NAVA")
 
-        Dim _ArrList As New ArrayList
         Try
             sqlconnNN.Open()
             Dim comm1 As SqlCommand = sqlconnNN.CreateCommand
@@ -138,7 +137,6 @@ Public Class BCR03_LOCK
     Private Sub BtnLockSRI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockSRI.Click
         Dim sqlconnSRI As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-sri.example;persist security info=False;initial catalog=TORTETIX_SRI")
 
-        Dim _ArrList As New ArrayList
         Try
             sqlconnSRI.Open()
             Dim comm1 As SqlCommand = sqlconnSRI.CreateCommand
@@ -186,7 +184,6 @@ Public Class BCR03_LOCK
     Private Sub BtnUnlockNN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUnlockNN.Click
         Dim sqlconnNN As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-nava.example;persist security info=False;initial catalog=TORTETIX_NAVA")
 
-        Dim _ArrList As New ArrayList
         Try
             sqlconnNN.Open()
             Dim comm1 As SqlCommand = sqlconnNN.CreateCommand
@@ -210,7 +207,6 @@ Public Class BCR03_LOCK
     Private Sub BtnUnlockSRI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUnlockSRI.Click
         Dim sqlconnSRI As New SqlConnection("packet size=4096;user id=" & CFUser & ";password=" & CFPasswd & ";data source=db-sri.example;persist security info=False;initial catalog=TORTETIX_SRI")
 
-        Dim _ArrList As New ArrayList
         Try
             sqlconnSRI.Open()
             Dim comm1 As SqlCommand = sqlconnSRI.CreateCommand
